@@ -42,10 +42,10 @@ Public Class Form_Zebra
             ' value of 0 still allows one. For example, N = 2 lists two files. Directory.GetFiles
             ' does not guarantee any order.
             If _Licznik <= Module_Form_Autor._Licencja_WersjaNr Or (_Licznik = 1 And Module_Form_Autor._Licencja_WersjaNr = 0) Then
-                ' LastIndexOf is 0-based and Mid is 1-based, so +2 skips the backslash. For
-                ' example, "C:\app\a.txt" has its last backslash at 6, and Mid from 8 gives
+                ' LastIndexOf is 0-based and Mid is 1-based, so +2 skips the separator. For
+                ' example, "C:\app\a.txt" has its last separator at 6, and Mid from 8 gives
                 ' "a.txt".
-                ComboBox_Etykieta.Items.Add(Mid(filePath, filePath.LastIndexOf("\") + 2))
+                ComboBox_Etykieta.Items.Add(Mid(filePath, filePath.LastIndexOf(Path.DirectorySeparatorChar) + 2))
             End If
         Next
 
