@@ -218,8 +218,8 @@ Public Class Form_Zebra
                         Else
                             Do While True
                                 If ((_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & array(j)).Length >= 25 Then
-                                    _Nazwa1 = Mid(((_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & array(j)), 1, InStrRev(_Nazwa1, " ") - 1)
-                                    _Nazwa2 = Mid(_Nazwa_Opis, (_Nazwa1.Length + 1), JK_MIN(_Nazwa_Opis.Length - (_Nazwa1.Length + 1), 25)).Trim
+                                    _Nazwa1 = Mid(((_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & array(j)), 1, _Nazwa1.Length)
+                                    _Nazwa2 = Mid(_Nazwa_Opis, (_Nazwa1.Length + 1), JK_MIN(_Nazwa_Opis.Length - _Nazwa1.Length, 25)).Trim
                                     Exit Do
                                 End If
                                 _Nazwa1 = (_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & array(j)
