@@ -16,6 +16,11 @@ Public Class DrukTests
         Dim _Dok = Dokument(10, "PZ 1/2026", Today, 1)
         Pozycja(_Dok, Towar("T1", _Nazwa, "", "5900000000011"), 1, _Ilosc)
         Pozycja(_Dok, Towar("T2", "Drugi"), 2, 2)
+        Return Otworz_Dokument()
+    End Function
+
+    ' The form with its first document selected.
+    Private Function Otworz_Dokument() As Form_Zebra
         Dim _Form = Otworz()
         _Form.DGV_Dok.Rows(0).Selected = True
         Return _Form
@@ -27,8 +32,7 @@ Public Class DrukTests
         Dim _Dok = Dokument(10, "PZ 1/2026", Today, 1)
         Pozycja(_Dok, Towar("MLEKO", "Mleko Laciate UHT 3,2% 1 litr karton", _Opis, "5900000000011"), 1, 7, 12.5D, 12.345D)
         Pozycja(_Dok, Towar("CHLEB", "Chleb"), 2, 3)
-        Using _Form = Otworz()
-            _Form.DGV_Dok.Rows(0).Selected = True
+        Using _Form = Otworz_Dokument()
             Assert.Empty(Drukuj(_Form))
         End Using
         Dim _Etykieta = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Etykieta.txt")) _
@@ -46,15 +50,13 @@ Public Class DrukTests
             Assert.Equal("", Wydruk(_Plik, 0))
         End Using
         JK_Biblioteka_1.JK_Rejestry.Rejestr_Zapisz("Ścieżka do drukarki ZEBRA", _Plik & "&")
-        Using _Form = Otworz()
-            _Form.DGV_Dok.Rows(0).Selected = True
+        Using _Form = Otworz_Dokument()
             Assert.Empty(Drukuj(_Form))
             Assert.Equal("", Wydruk(_Plik & "&", 0))
         End Using
         JK_Biblioteka_1.JK_Rejestry.Rejestr_Zapisz("Ścieżka do drukarki ZEBRA", _Plik)
         JK_Biblioteka_1.JK_Rejestry.Rejestr_Zapisz("Domyslna etykieta", "Brak.txt")
-        Using _Form = Otworz()
-            _Form.DGV_Dok.Rows(0).Selected = True
+        Using _Form = Otworz_Dokument()
             Assert.Contains("Brak wzoru etykiety!", Assert.Single(Drukuj(_Form)))
             Assert.Equal("", Wydruk(_Plik, 0))
         End Using

@@ -1,13 +1,9 @@
-Imports Microsoft.Win32
-
 ' Issue 2: start, documents, items and the catalogue, through Form_Zebra as the program opens it.
 Public Class StartTests
-    Private ReadOnly _Dok1, _Dok2 As Integer
-
     Public Sub New()
         Wyczysc()
-        _Dok1 = Dokument(10, "PZ 1/2026", #2026-01-10#, 1)
-        _Dok2 = Dokument(10, "PZ 'B' 2/2026", #2026-01-10#, 2)
+        Dim _Dok1 = Dokument(10, "PZ 1/2026", #2026-01-10#, 1)
+        Dokument(10, "PZ 'B' 2/2026", #2026-01-10#, 2)
         Dokument(10, "PZ 3/2025", #2025-12-31#, 3)
         Dokument(12, "PW 1/2026", #2026-02-01#, 1)
         Dim _Mleko = Towar("MLEKO", "Mleko", "", "5900000000011")
