@@ -165,6 +165,7 @@ Public Class Form_Zebra
         '                           odczyt z pliku
         _reader = New StreamReader(My.Application.Info.DirectoryPath & "\" & ComboBox_Etykieta.Text)
         _Wzor_Etykiety = _reader.ReadToEnd()
+        _reader.Close()
 
         '**************************************************************************************************
         '                           Drukowanie
@@ -225,7 +226,7 @@ Public Class Form_Zebra
                                 _Nazwa1 = (_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & array(j)
 
                                 j = j + 1
-                                If j > array.Length Then
+                                If j >= array.Length Then
                                     Exit Do
 
                                 End If
@@ -310,7 +311,7 @@ Public Class Form_Zebra
                 ' Create or overwrite the file. 
                 Dim fs As FileStream = File.Create(_Sciezka & "etykieta.txt")
                 ' Add text to the file.
-                Dim info As Byte() = New UTF8Encoding(True).GetBytes(_etykieta)
+                Dim info As Byte() = Encoding.GetEncoding(1250).GetBytes(_etykieta)
                 fs.Write(info, 0, info.Length)
 
                 fs.Close()
@@ -339,12 +340,14 @@ Public Class Form_Zebra
             myProcess = New Process
             myProcess.StartInfo = psi
             ' The same Process object is started once per copy, and each Start launches a new cmd.
-            ' Only the last process's output is read. Any failure in this block is swallowed
-            ' without a message.
+            ' Each process's output is read to the end and closed before the next start. Any
+            ' failure in this block is swallowed without a message.
             For i As Integer = 1 To _Ile_Razy
                 myProcess.Start()
+                _Wynik = myProcess.StandardOutput.ReadToEnd()
+                myProcess.StandardOutput.Close()
             Next
-            _Wynik = myProcess.StandardOutput.ReadToEnd()
+            myProcess.Dispose()
         Catch ex As Exception
         End Try
 
@@ -449,7 +452,7 @@ Public Class Form_Zebra
             ElseIf zn = "Ś" Then
                 zmiana_kodowania_win_dos = zmiana_kodowania_win_dos & ChrW(&H98)
             ElseIf zn = "Ź" Then
-                zmiana_kodowania_win_dos = zmiana_kodowania_win_dos & " "
+                zmiana_kodowania_win_dos = zmiana_kodowania_win_dos & ChrW(&HA0)
             ElseIf zn = "Ż" Then
                 zmiana_kodowania_win_dos = zmiana_kodowania_win_dos & "ˇ"
             ElseIf zn = "ą" Then

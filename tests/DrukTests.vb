@@ -64,13 +64,13 @@ Public Class DrukTests
 
     <Fact>
     Public Sub Czy_ogonki_maps_or_strips_Polish_letters()
-        Using _Form = Otworz_Z("Żółć", 1)
+        Using _Form = Otworz_Z("Żółć Źle", 1)
             Drukuj(_Form)
-            Assert.Contains("^FDZolc^FS", Wydruk(_Plik, 1))
+            Assert.Contains("^FDZolc Zle^FS", Wydruk(_Plik, 1))
             File.Delete(_Plik)
             JK_Biblioteka_1.JK_Rejestry.Rejestr_Zapisz("Czy ogonki", " tak ")
             Drukuj(_Form)
-            Assert.Contains("^FDˇ˘’Ť^FS", Wydruk(_Plik, 1))
+            Assert.Contains("^FDˇ˘’Ť " & ChrW(&HA0) & "le^FS", Wydruk(_Plik, 1))
         End Using
     End Sub
 

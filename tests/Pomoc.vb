@@ -63,13 +63,14 @@ Public Module Pomoc
         Return _Teksty
     End Function
 
-    ' What reached the printer file, waiting up to 10 s for the expected number of labels (1 s for none).
+    ' What reached the printer file, read in code page 1250 as the program writes it, waiting up to 10 s
+    ' for the expected number of labels (1 s for none).
     Public Function Wydruk(ByVal _Plik As String, ByVal _Ile As Integer) As String
         Dim _Koniec = Now.AddSeconds(IIf(_Ile = 0, 1, 10))
         Dim _Wynik As String = ""
         Do While Now < _Koniec And (_Ile = 0 Or (_Wynik.Length - _Wynik.Replace("^XA", "").Length) / 3 < _Ile)
             Threading.Thread.Sleep(50)
-            If File.Exists(_Plik) Then _Wynik = File.ReadAllText(_Plik)
+            If File.Exists(_Plik) Then _Wynik = File.ReadAllText(_Plik, Text.Encoding.GetEncoding(1250))
         Loop
         Return _Wynik
     End Function
