@@ -208,25 +208,25 @@ Public Class Form_Zebra
                         _Nazwa2 = ""
                     Else
 
-                        Dim array() As String = _Nazwa_Opis.Split(New Char() {" "c})
+                        Dim _Slowa() As String = _Nazwa_Opis.Split(New Char() {" "c})
                         Dim j As Integer = 0
                         ' If the first word is 25 characters or longer, the name is cut at fixed
                         ' positions. For example, a 60-character word gives characters 1-25 and
                         ' 26-50, and the rest is dropped.
-                        If array(j).Length >= 25 Then
+                        If _Slowa(j).Length >= 25 Then
                             _Nazwa1 = Mid(_Nazwa_Opis, 1, 25)
                             _Nazwa2 = Mid(_Nazwa_Opis, 26, JK_MIN(_Nazwa_Opis.Length - 25, 25))
                         Else
                             Do While True
-                                If ((_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & array(j)).Length >= 25 Then
-                                    _Nazwa1 = Mid(((_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & array(j)), 1, _Nazwa1.Length)
+                                If ((_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & _Slowa(j)).Length >= 25 Then
+                                    _Nazwa1 = Mid(((_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & _Slowa(j)), 1, _Nazwa1.Length)
                                     _Nazwa2 = Mid(_Nazwa_Opis, (_Nazwa1.Length + 1), JK_MIN(_Nazwa_Opis.Length - _Nazwa1.Length, 25)).Trim
                                     Exit Do
                                 End If
-                                _Nazwa1 = (_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & array(j)
+                                _Nazwa1 = (_Nazwa1) & IIf(_Nazwa1.Trim <> "", " ", "") & _Slowa(j)
 
                                 j = j + 1
-                                If j >= array.Length Then
+                                If j >= _Slowa.Length Then
                                     Exit Do
 
                                 End If
