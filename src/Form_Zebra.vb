@@ -244,19 +244,19 @@ Public Class Form_Zebra
                         _Nazwa2 = zmiana_kodowania_bez_ogonkow(_Nazwa2)
                     End If
 
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@k@@", "" & _MyRow.Cells("DGV_Elem_Kod").Value.ToString & "")
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@n@@", "" & _Nazwa1 & "")
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@n2@@", "" & _Nazwa2 & "")
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@k@@", _MyRow.Cells("DGV_Elem_Kod").Value.ToString)
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@n@@", _Nazwa1)
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@n2@@", _Nazwa2)
                     ' In the template, the literal digits 1234567890128 stand where the barcode
                     ' goes, so the template's sample barcode must be exactly this string.
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "1234567890128", "" & _MyRow.Cells("DGV_Elem_EAN").Value.ToString & "")
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "1234567890128", _MyRow.Cells("DGV_Elem_EAN").Value.ToString)
                     ' Price is split into an integer part ending in "." and a two-digit fraction
                     ' that is truncated, not rounded. For example, 12.345 gives "12." and "34",
                     ' and 12.5 gives "12." and "50".
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@cb@@", "" & Math.Truncate(_MyRow.Cells("DGV_Elem_CBrutto").Value) & ".")
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@gb@@", "" & Format(Math.Truncate((_MyRow.Cells("DGV_Elem_CBrutto").Value - Math.Truncate(_MyRow.Cells("DGV_Elem_CBrutto").Value)) * 100), "00") & "")
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@cn@@", "" & Math.Truncate(_MyRow.Cells("DGV_Elem_CNetto").Value) & ".")
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@gn@@", "" & Format(Math.Truncate((_MyRow.Cells("DGV_Elem_CNetto").Value - Math.Truncate(_MyRow.Cells("DGV_Elem_CNetto").Value)) * 100), "00") & "")
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@cb@@", Math.Truncate(_MyRow.Cells("DGV_Elem_CBrutto").Value) & ".")
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@gb@@", Format(Math.Truncate((_MyRow.Cells("DGV_Elem_CBrutto").Value - Math.Truncate(_MyRow.Cells("DGV_Elem_CBrutto").Value)) * 100), "00"))
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@cn@@", Math.Truncate(_MyRow.Cells("DGV_Elem_CNetto").Value) & ".")
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@gn@@", Format(Math.Truncate((_MyRow.Cells("DGV_Elem_CNetto").Value - Math.Truncate(_MyRow.Cells("DGV_Elem_CNetto").Value)) * 100), "00"))
                     _Opis0 = ""
                     _Opis1 = ""
                     _Opis2 = ""
@@ -281,9 +281,9 @@ Public Class Form_Zebra
                         _Opis2 = Mid(_Opis, 51, JK_MIN(_Opis.Length - 50, 25))
                     End If
 
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@o@@", "" & _Opis0 & "")
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@o2@@", "" & _Opis1 & "")
-                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@o3@@", "" & _Opis2 & "")
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@o@@", _Opis0)
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@o2@@", _Opis1)
+                    _Wzor_Etykiety_Do_Druku = Replace(_Wzor_Etykiety_Do_Druku, "@@o3@@", _Opis2)
                     ' In demo mode each row gets at most 5 copies.
                     Wydruk_Etykiety(_Wzor_Etykiety_Do_Druku, IIf(demo, JK_MIN(5, CInt(_MyRow.Cells("DGV_Elem_Etykiet").Value)), CInt(_MyRow.Cells("DGV_Elem_Etykiet").Value)))
 
