@@ -324,7 +324,6 @@ Public Class Form_Zebra
         ' wydruk
         Dim myProcess As Process
         Dim psi As ProcessStartInfo
-        Dim _Wynik As String
         Try
             Dim _Drukarka As String = Rejestr_Odczytaj("Ścieżka do drukarki ZEBRA").ToString.Trim
             ' The printer path is pasted into a cmd command line, so a value containing any of
@@ -344,7 +343,7 @@ Public Class Form_Zebra
             ' failure in this block is swallowed without a message.
             For i As Integer = 1 To _Ile_Razy
                 myProcess.Start()
-                _Wynik = myProcess.StandardOutput.ReadToEnd()
+                myProcess.StandardOutput.ReadToEnd()
                 myProcess.StandardOutput.Close()
             Next
             myProcess.Dispose()
