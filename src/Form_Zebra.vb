@@ -219,7 +219,6 @@ Public Class Form_Zebra
                         Else
                             Do While True
                                 If (_Nazwa1 & IIf(_Nazwa1.Trim <> "", " ", "") & _Slowa(j)).Length >= 25 Then
-                                    _Nazwa1 = Mid(_Nazwa1 & IIf(_Nazwa1.Trim <> "", " ", "") & _Slowa(j), 1, _Nazwa1.Length)
                                     _Nazwa2 = Mid(_Nazwa_Opis, _Nazwa1.Length + 1, JK_MIN(_Nazwa_Opis.Length - _Nazwa1.Length, 25)).Trim
                                     Exit Do
                                 End If
